@@ -162,7 +162,7 @@ Public Class ControlWindow
             YTextBox.Text = 180 + (CDbl(YTextBox.Text) + 180)
         ElseIf CDbl(YTextBox.Text) <= 180 AndAlso CDbl(YTextBox.Text) >= (-180) Then
         Else
-            YTextBox.Text = XRot
+            YTextBox.Text = YRot
         End If
 
         YRot = CDbl(YTextBox.Text)
@@ -176,7 +176,7 @@ Public Class ControlWindow
             ZTextBox.Text = 180 + (CDbl(ZTextBox.Text) + 180)
         ElseIf CDbl(ZTextBox.Text) <= 180 AndAlso CDbl(ZTextBox.Text) >= (-180) Then
         Else
-            ZTextBox.Text = XRot
+            ZTextBox.Text = ZRot
         End If
 
         ZRot = CDbl(ZTextBox.Text)

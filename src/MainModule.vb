@@ -532,7 +532,7 @@ Module MainModule
     End Sub
 
     Public Sub UpdateDistributionMap()
-        With MainWindow.DistributionMap.DistributionMapChart
+        With DistributionMap.DistributionMapChart
             ' Pads the axis by 3 below and 2 above the rows 0..N-1. The marker lines are drawn
             ' across that full span.
             .ChartAreas(0).AxisY.Maximum = Mol2BondNumber + 2

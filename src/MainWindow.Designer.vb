@@ -52,6 +52,7 @@ Partial Class MainWindow
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.ChartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParametersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ColorGageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AromaticityIndexBird1985ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RHOMAModelKrygowski1993ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -158,7 +159,7 @@ Partial Class MainWindow
         '
         'DataToolStripMenuItem
         '
-        Me.DataToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mol2ToolStripMenuItem, Me.ToolStripSeparator3, Me.CorrdinatesToolStripMenuItem, Me.ToolStripSeparator4, Me.ChartToolStripMenuItem, Me.ParametersToolStripMenuItem})
+        Me.DataToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mol2ToolStripMenuItem, Me.ToolStripSeparator3, Me.CorrdinatesToolStripMenuItem, Me.ToolStripSeparator4, Me.ChartToolStripMenuItem, Me.ParametersToolStripMenuItem, Me.ColorGageToolStripMenuItem})
         Me.DataToolStripMenuItem.Name = "DataToolStripMenuItem"
         Me.DataToolStripMenuItem.Size = New System.Drawing.Size(55, 24)
         Me.DataToolStripMenuItem.Text = "Data"
@@ -210,6 +211,12 @@ Partial Class MainWindow
         Me.ParametersToolStripMenuItem.Name = "ParametersToolStripMenuItem"
         Me.ParametersToolStripMenuItem.Size = New System.Drawing.Size(168, 26)
         Me.ParametersToolStripMenuItem.Text = "Parameters"
+        '
+        'ColorGageToolStripMenuItem
+        '
+        Me.ColorGageToolStripMenuItem.Name = "ColorGageToolStripMenuItem"
+        Me.ColorGageToolStripMenuItem.Size = New System.Drawing.Size(168, 26)
+        Me.ColorGageToolStripMenuItem.Text = "Color Gage"
         '
         'AromaticityIndexBird1985ToolStripMenuItem
         '
@@ -468,6 +475,7 @@ Partial Class MainWindow
     Friend WithEvents ColorGage As DataVisualization.Charting.Chart
     Friend WithEvents ColorGageBackImagePictureBox As PictureBox
     Friend WithEvents ParametersToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ColorGageToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AromaticityIndexBird1985ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents RHOMAModelKrygowski1993ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ColorGageParameterLabel As Label

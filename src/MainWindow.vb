@@ -467,7 +467,7 @@ Public Class MainWindow
     End Sub
 
 
-    Private Sub ColorGageToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ColorGageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ColorGageToolStripMenuItem.Click
 
         ColorGageTestWindow.Show()
 

@@ -9,8 +9,11 @@ Public NotInheritable Class SplashScreen1
         Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
         Copyright.Text = My.Application.Info.Copyright
 
+        ' Under Mono a Show inside Load maps the window only after a Hide, and DoEvents paints it.
+        Me.Hide()
         Me.Show()
         Me.Refresh()
+        Application.DoEvents()
         ' Sleep blocks the UI thread for three seconds; Show and Refresh come first so the form is
         ' painted before the wait.
         System.Threading.Thread.Sleep(3000)
