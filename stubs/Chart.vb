@@ -94,7 +94,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Private Shared Function Place(position As ElementPosition, within As RectangleF) As RectangleF
             If position.Auto Then Return within
-            Return New RectangleF(within.X + within.Width * position.X / 100, within.Y + within.Height * position.Y / 100,
+            Return New RectangleF(within.X, within.Y + within.Height * position.Y / 100,
                                   within.Width * position.Width / 100, within.Height * position.Height / 100)
         End Function
 

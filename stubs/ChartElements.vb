@@ -42,7 +42,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
     End Class
 
-    ''' <summary>Elements by number and by name; adding, removing or clearing redraws.</summary>
+    ''' <summary>Elements by number and by name; adding or clearing redraws.</summary>
     Public Class ChartElementCollection(Of T As {ChartElement, New})
         Inherits Collection(Of T)
         Friend Owner As ChartElement
@@ -65,11 +65,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Owner.Changed()
         End Sub
 
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            Owner.Changed()
-        End Sub
-
         Protected Overrides Sub ClearItems()
             MyBase.ClearItems()
             Owner.Changed()
@@ -79,7 +74,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     ''' <summary>Placement in percent of the chart (or of the area, for the inner plot).</summary>
     Public Class ElementPosition
         Public Property Auto As Boolean = True
-        Public Property X As Single
         Public Property Y As Single
         Public Property Width As Single
         Public Property Height As Single

@@ -23,18 +23,20 @@ Public Class AppFixture
     End Sub
 
     Public Shared Function DataFile(name As String) As String
-        Return IO.Path.Combine(IO.Path.GetDirectoryName(GetType(AppFixture).Assembly.Location), name)
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
     End Function
 
     Public Shared Function WaitFor(Of T)(condition As Func(Of T)) As T
         Dim deadline As Date = Now.AddSeconds(30)
+        Dim lastError As Exception = Nothing
         Do
             Try
                 Dim result As T = condition()
                 If Not Equals(result, Nothing) AndAlso Not Equals(result, False) Then Return result
-            Catch ex As Exception When Now < deadline
+            Catch ex As Exception
+                lastError = ex
             End Try
-            If Now > deadline Then Throw New TimeoutException()
+            If Now > deadline Then Throw New TimeoutException("Waited 30 s in " & New StackFrame(1).GetMethod().Name, lastError)
             Thread.Sleep(100)
         Loop
     End Function
@@ -51,22 +53,42 @@ Public Class AppFixture
         Window.Invoke(a)
     End Sub
 
-    ''' <summary>Clicks a menu item as the user would and, once the dialog titled title is up, types the answer.</summary>
-    Public Sub Answer(click As ToolStripItem, title As String, answer As String)
+    ''' <summary>The main chart's series of a bond, by its label, or of an axis line.</summary>
+    Public Function Bond(label As String) As DataVisualization.Charting.Series
+        Return Ui(Function() Window.MainChart.Series(label))
+    End Function
+
+    ''' <summary>Mono's own dialog (file dialog or message box) that is up, if any.</summary>
+    Public Function Dialog() As Form
+        Return Ui(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Assembly Is GetType(Form).Assembly))
+    End Function
+
+    ''' <summary>Clicks a menu item as the user would; once its dialog is up, types the answer and Return.</summary>
+    Public Sub Answer(click As ToolStripItem, text As String)
         Window.BeginInvoke(Sub() click.PerformClick())
-        WaitFor(Function() Ui(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Text = title AndAlso f.Visible)))
+        Dim shown As Form = WaitFor(Function() Dialog())
         Thread.Sleep(500)
-        If answer <> "" Then Xdotool("type --delay 5 """ & answer & """")
+        If text <> "" Then Xdotool("type --delay 25 """ & text & """")
         Xdotool("key Return")
-        WaitFor(Function() Ui(Function() Not Application.OpenForms.Cast(Of Form).Any(Function(f) f.Text = title)))
+        WaitFor(Function() Ui(Function() Not shown.Visible))
     End Sub
 
     Public Sub Import(name As String)
-        Answer(Window.ImportToolStripMenuItem, "Open", DataFile(name))
+        Answer(Window.ImportToolStripMenuItem, DataFile(name))
         WaitFor(Function() Ui(Function() InputFilePath = DataFile(name) AndAlso OpenForm(Of DistributionMap)() IsNot Nothing))
     End Sub
 
-    Public Shared Sub Xdotool(arguments As String)
-        Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False}).WaitForExit()
-    End Sub
+    ''' <summary>Imports with a new Control Window, which takes its boxes and lists from the reset values.</summary>
+    Public Function Fresh(name As String) As ControlWindow
+        Ui(Sub() OpenForm(Of ControlWindow)()?.Close())
+        Import(name)
+        Return Ui(Function() OpenForm(Of ControlWindow)())
+    End Function
+
+    Public Shared Function Xdotool(arguments As String) As String
+        Dim run As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim output As String = run.StandardOutput.ReadToEnd()
+        run.WaitForExit()
+        Return output
+    End Function
 End Class

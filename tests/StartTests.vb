@@ -15,4 +15,20 @@ Public Class StartTests
         Assert.Equal(7, RHOMAModelKrygowskiParameterDataTable.Rows.Count)
         Assert.Null(AppFixture.OpenForm(Of SplashScreen1)())
     End Sub
+
+    <Fact>
+    Public Sub FileExitEndsTheProgram()
+        Dim windows = Function() AppFixture.Xdotool("search --name ""^Bond Alternation Visualizer$""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim before As String() = windows()
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & AppFixture.DataFile("App.exe") & """") With {.UseShellExecute = False})
+        Dim window As String = AppFixture.WaitFor(Function() windows().Except(before).FirstOrDefault())
+        Threading.Thread.Sleep(1000)
+
+        ' Opens File, goes up to its last item, Exit, and takes it.
+        AppFixture.Xdotool("mousemove --window " & window & " 29 14 click 1")
+        Threading.Thread.Sleep(500)
+        AppFixture.Xdotool("key Up Return")
+        Assert.True(program.WaitForExit(20000))
+        Assert.Equal(0, program.ExitCode)
+    End Sub
 End Class
