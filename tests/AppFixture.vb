@@ -17,7 +17,8 @@ Public Class AppFixture
         Dim uiThread As New Thread(Sub() MainModule.Main()) With {.IsBackground = True}
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.Start()
-        SplashVersion = WaitFor(Function() OpenForm(Of SplashScreen1)()?.Version.Text)
+        ' The splash is visible before its Load has put the version into its line.
+        SplashVersion = WaitFor(Function() {OpenForm(Of SplashScreen1)()?.Version.Text}.FirstOrDefault(Function(text) text IsNot Nothing AndAlso Not text.Contains("{")))
         Window = WaitFor(Function() OpenForm(Of MainWindow)())
         WaitFor(Function() RHOMAModelKrygowskiParameterDataTable.Rows.Count = 7)
     End Sub
