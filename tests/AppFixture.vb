@@ -69,9 +69,16 @@ Public Class AppFixture
         Window.BeginInvoke(Sub() click.PerformClick())
         Dim shown As Form = WaitFor(Function() Dialog())
         Thread.Sleep(500)
-        If text <> "" Then Xdotool("type --delay 25 """ & text & """")
-        Xdotool("key Return")
+        If text <> "" Then Keys(shown, "type --delay 25 """ & text & """")
+        Keys(shown, "key Return")
         WaitFor(Function() Ui(Function() Not shown.Visible))
+    End Sub
+
+    ''' <summary>With no window manager, X sends keys to the window under the pointer: once the form has the focus, puts the pointer on it and sends them.</summary>
+    Public Sub Keys(form As Form, arguments As String)
+        WaitFor(Function() Ui(Function() form.ContainsFocus))
+        Dim centre As Point = Ui(Function() form.PointToScreen(New Point(form.ClientSize.Width \ 2, form.ClientSize.Height \ 2)))
+        Xdotool("mousemove " & centre.X & " " & centre.Y & " " & arguments)
     End Sub
 
     Public Sub Import(name As String)

@@ -43,7 +43,7 @@ Public Class ImportTests
         App.Answer(App.Window.ImportToolStripMenuItem, wrong)
         Dim box As Form = AppFixture.WaitFor(Function() App.Dialog())
         Assert.Equal("File Extention Invalid", box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-        AppFixture.Xdotool("key Return")
+        App.Keys(box, "key Return")
         AppFixture.WaitFor(Function() App.Dialog() Is Nothing)
 
         Assert.Equal(11, Mol2BondNumber)
