@@ -45,101 +45,104 @@ Public Class ControlWindow
 
     'ボタンクリックでのX軸動かす機能
     Private Sub XLLLButton_Click(sender As Object, e As EventArgs) Handles XLLLButton.Click
-        ' Steps are 30, 5 and 1 degrees. This assignment fires XTextBox_TextChanged, which wraps
-        ' the angle and stores XRot before the UpdateAll below runs.
-        XTextBox.Text = CDbl(XTextBox.Text) - 30
+        ' Steps are 30, 5 and 1 degrees from the stored angle, which a box still being typed in
+        ' leaves as it was. This assignment fires XTextBox_TextChanged, which wraps the angle and
+        ' stores XRot before the UpdateAll below runs.
+        XTextBox.Text = XRot - 30
         UpdateAll()
     End Sub
 
     Private Sub XLLButton_Click(sender As Object, e As EventArgs) Handles XLLButton.Click
-        XTextBox.Text = CDbl(XTextBox.Text) - 5
+        XTextBox.Text = XRot - 5
         UpdateAll()
     End Sub
 
     Private Sub XLButton_Click(sender As Object, e As EventArgs) Handles XLButton.Click
-        XTextBox.Text = CDbl(XTextBox.Text) - 1
+        XTextBox.Text = XRot - 1
         UpdateAll()
     End Sub
 
     Private Sub XRButton_Click(sender As Object, e As EventArgs) Handles XRButton.Click
-        XTextBox.Text = CDbl(XTextBox.Text) + 1
+        XTextBox.Text = XRot + 1
         UpdateAll()
     End Sub
 
     Private Sub XRRButton_Click(sender As Object, e As EventArgs) Handles XRRButton.Click
-        XTextBox.Text = CDbl(XTextBox.Text) + 5
+        XTextBox.Text = XRot + 5
         UpdateAll()
     End Sub
 
     Private Sub XRRRButton_Click(sender As Object, e As EventArgs) Handles XRRRButton.Click
-        XTextBox.Text = CDbl(XTextBox.Text) + 30
+        XTextBox.Text = XRot + 30
         UpdateAll()
     End Sub
 
     'ボタンクリックでのY軸を動かす機能
     Private Sub YLLLButton_Click(sender As Object, e As EventArgs) Handles YLLLButton.Click
-        YTextBox.Text = CDbl(YTextBox.Text) - 30
+        YTextBox.Text = YRot - 30
         UpdateAll()
     End Sub
 
     Private Sub YLLButton_Click(sender As Object, e As EventArgs) Handles YLLButton.Click
-        YTextBox.Text = CDbl(YTextBox.Text) - 5
+        YTextBox.Text = YRot - 5
         UpdateAll()
     End Sub
 
     Private Sub YLButton_Click(sender As Object, e As EventArgs) Handles YLButton.Click
-        YTextBox.Text = CDbl(YTextBox.Text) - 1
+        YTextBox.Text = YRot - 1
         UpdateAll()
     End Sub
 
     Private Sub YRButton_Click(sender As Object, e As EventArgs) Handles YRButton.Click
-        YTextBox.Text = CDbl(YTextBox.Text) + 1
+        YTextBox.Text = YRot + 1
         UpdateAll()
     End Sub
 
     Private Sub YRRButton_Click(sender As Object, e As EventArgs) Handles YRRButton.Click
-        YTextBox.Text = CDbl(YTextBox.Text) + 5
+        YTextBox.Text = YRot + 5
         UpdateAll()
     End Sub
 
     Private Sub YRRRButton_Click(sender As Object, e As EventArgs) Handles YRRRButton.Click
-        YTextBox.Text = CDbl(YTextBox.Text) + 30
+        YTextBox.Text = YRot + 30
         UpdateAll()
     End Sub
 
     'ボタンクリックでのZ軸を動かす機能
     Private Sub ZLLLButton_Click(sender As Object, e As EventArgs) Handles ZLLLButton.Click
-        ZTextBox.Text = CDbl(ZTextBox.Text) - 30
+        ZTextBox.Text = ZRot - 30
         UpdateAll()
     End Sub
 
     Private Sub ZLLButton_Click(sender As Object, e As EventArgs) Handles ZLLButton.Click
-        ZTextBox.Text = CDbl(ZTextBox.Text) - 5
+        ZTextBox.Text = ZRot - 5
         UpdateAll()
     End Sub
 
     Private Sub ZLButton_Click(sender As Object, e As EventArgs) Handles ZLButton.Click
-        ZTextBox.Text = CDbl(ZTextBox.Text) - 1
+        ZTextBox.Text = ZRot - 1
         UpdateAll()
     End Sub
 
     Private Sub ZRButton_Click(sender As Object, e As EventArgs) Handles ZRButton.Click
-        ZTextBox.Text = CDbl(ZTextBox.Text) + 1
+        ZTextBox.Text = ZRot + 1
         UpdateAll()
     End Sub
 
     Private Sub ZRRButton_Click(sender As Object, e As EventArgs) Handles ZRRButton.Click
-        ZTextBox.Text = CDbl(ZTextBox.Text) + 5
+        ZTextBox.Text = ZRot + 5
         UpdateAll()
     End Sub
 
     Private Sub ZRRRButton_Click(sender As Object, e As EventArgs) Handles ZRRRButton.Click
-        ZTextBox.Text = CDbl(ZTextBox.Text) + 30
+        ZTextBox.Text = ZRot + 30
         UpdateAll()
     End Sub
 
     'テキストボックスからの分子回転角の入力
     Private Sub XTextBox_TextChanged(sender As Object, e As EventArgs) Handles XTextBox.TextChanged
+        ' Text that is not a number yet, such as an empty box or a lone minus sign, is skipped.
+        If Not IsNumeric(XTextBox.Text) Then Exit Sub
         ' Wraps by 360 degrees, e.g. 190 becomes -170. Assigning Text re-fires this handler, so a
         ' value like 600 goes to 240 and then to -120.
         If CDbl(XTextBox.Text) > 180 Then
@@ -156,6 +159,7 @@ Public Class ControlWindow
     End Sub
 
     Private Sub YTextBox_TextChanged(sender As Object, e As EventArgs) Handles YTextBox.TextChanged
+        If Not IsNumeric(YTextBox.Text) Then Exit Sub
         If CDbl(YTextBox.Text) > 180 Then
             YTextBox.Text = (-180) + (CDbl(YTextBox.Text) - 180)
         ElseIf CDbl(YTextBox.Text) < (-180) Then
@@ -170,6 +174,7 @@ Public Class ControlWindow
     End Sub
 
     Private Sub ZTextBox_TextChanged(sender As Object, e As EventArgs) Handles ZTextBox.TextChanged
+        If Not IsNumeric(ZTextBox.Text) Then Exit Sub
         If CDbl(ZTextBox.Text) > 180 Then
             ZTextBox.Text = (-180) + (CDbl(ZTextBox.Text) - 180)
         ElseIf CDbl(ZTextBox.Text) < (-180) Then
@@ -185,9 +190,9 @@ Public Class ControlWindow
 
     'テキストボックスからのGain,Centerの入力
     Private Sub GainTextBox_TextChanged(sender As Object, e As EventArgs) Handles GainTextBox.TextChanged
-        ' An empty box is skipped because CDbl would throw on empty text, and clearing the box
-        ' before typing a new value is normal.
-        If GainTextBox.Text = "" Then
+        ' A box that holds no number yet is skipped because CDbl would throw on it, and clearing
+        ' the box before typing a new value, or starting it with "-" or ".", is normal.
+        If Not IsNumeric(GainTextBox.Text) Then
             Exit Sub
         Else
             Gain = CDbl(GainTextBox.Text)
@@ -196,7 +201,7 @@ Public Class ControlWindow
     End Sub
 
     Private Sub CenterTextBox_TextChanged(sender As Object, e As EventArgs) Handles CenterTextBox.TextChanged
-        If CenterTextBox.Text = "" Then
+        If Not IsNumeric(CenterTextBox.Text) Then
             Exit Sub
         Else
             Center = CDbl(CenterTextBox.Text)
@@ -221,7 +226,7 @@ Public Class ControlWindow
 
     '結合部の太さのテキストボックス処理
     Private Sub WidthTextBox_TextChanged(sender As Object, e As EventArgs) Handles WidthTextBox.TextChanged
-        If WidthTextBox.Text = "" Then
+        If Not IsNumeric(WidthTextBox.Text) Then
             Exit Sub
         Else
             BondWidth = CDbl(WidthTextBox.Text)

@@ -305,10 +305,10 @@ Module MainModule
 
         While Tmp <= 2
             BodyColorData = 1 / (1 + Math.Exp(-2 * Gain * Math.Log(254) * (Tmp - Center)))
-            BodyColorDifferential = Gain * BodyColorData * (1 - BodyColorData)
+            BodyColorDifferential = 2 * Gain * Math.Log(254) * BodyColorData * (1 - BodyColorData)
             ' The sign of f'' follows (1 - 2f). It is positive below Center and negative above, so
             ' IFP1 lands left of Center and IFP2 lands right of it.
-            BodyColorSecondDifferential = (Gain ^ 2) * BodyColorData * (1 - BodyColorData) * (1 - 2 * BodyColorData)
+            BodyColorSecondDifferential = ((2 * Gain * Math.Log(254)) ^ 2) * BodyColorData * (1 - BodyColorData) * (1 - 2 * BodyColorData)
 
             DataRow = ColorGageDataTable.NewRow()
             DataRow.Item("BO") = Tmp
@@ -384,6 +384,7 @@ Module MainModule
 
         '   #確定
         GageGraphics.Dispose()
+        If MainWindow.ColorGageBackImagePictureBox.Image IsNot Nothing Then MainWindow.ColorGageBackImagePictureBox.Image.Dispose()
         MainWindow.ColorGageBackImagePictureBox.Image = GageBitmap
 
     End Sub

@@ -19,12 +19,15 @@ Public Class SaveImageSize
     Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
 
         Dim NewPicture As Bitmap = New Bitmap(PictureWidth, PictureHeigth)
+        Dim ChartSize As Size = MainWindow.MainChart.Size
 
-        ' The chart is resized before drawing so that it renders at the target size.
+        ' The chart is resized before drawing so that it renders at the target size, and given its
+        ' own size back afterwards.
         MainWindow.MainChart.Width = PictureWidth
         MainWindow.MainChart.Height = PictureHeigth
 
         MainWindow.MainChart.DrawToBitmap(NewPicture, New Rectangle(0, 0, PictureWidth, PictureHeigth))
+        MainWindow.MainChart.Size = ChartSize
 
         NewPicture.Save(MainWindow.SavePictureSaveFileDialog.FileName)
         NewPicture.Dispose()
@@ -34,8 +37,9 @@ Public Class SaveImageSize
 
     Private Sub SaveZoomTextBox_TextChanged(sender As Object, e As EventArgs) Handles SaveZoomTextBox.TextChanged
 
-        ' Non-numeric text leaves the last computed size in place, so OK uses the last valid zoom.
-        If Not IsNumeric(SaveZoomTextBox.Text) Then Exit Sub
+        ' Non-numeric text, or a zoom of zero or less, leaves the last computed size in place, so OK
+        ' uses the last valid zoom.
+        If Not IsNumeric(SaveZoomTextBox.Text) OrElse CDbl(SaveZoomTextBox.Text) <= 0 Then Exit Sub
 
         PictureWidth = (CDbl(SaveZoomTextBox.Text) / 100.0) * MainWindow.MainChart.Width
         PictureHeigth = (CDbl(SaveZoomTextBox.Text) / 100.0) * MainWindow.MainChart.Height

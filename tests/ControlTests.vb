@@ -34,6 +34,7 @@ Public Class ControlTests
         App.Ui(Sub()
                    control.GainTextBox.Text = "2"
                    control.CenterTextBox.Text = ""
+                   control.CenterTextBox.Text = "-"
                    control.CenterTextBox.Text = "1.7"
                End Sub)
         Assert.Equal({2.0, 1.7}, {Gain, Center})
@@ -136,6 +137,7 @@ Public Class ControlTests
         Dim expected As New Size(CInt(chartSize.Width * 0.5), CInt(chartSize.Height * 0.5))
         Assert.Equal(expected.Width & "X" & expected.Height, App.Ui(Function() sizeWindow.SaveSizeTextBox.Text))
         App.Ui(Sub() sizeWindow.OKButton.PerformClick())
+        Assert.Equal(chartSize, App.Ui(Function() App.Window.MainChart.Size))
 
         Using saved As New Bitmap(picture)
             Assert.Equal(expected, saved.Size)

@@ -68,6 +68,12 @@ Public Class RuleTests
                End Sub)
         Assert.Equal({-120.0, 170.0, 180.0}, {XRot, YRot, ZRot})
         Assert.Equal("170", App.Ui(Function() control.YTextBox.Text))
+
+        App.Ui(Sub()
+                   control.XTextBox.Text = "-"
+                   control.XRButton.PerformClick()
+               End Sub)
+        Assert.Equal(-119.0, XRot)
     End Sub
 
     <Fact>
