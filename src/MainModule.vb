@@ -152,13 +152,13 @@ Module MainModule
     Public Function Rotation(X As Double, Y As Double, Z As Double, XRot As Double, YRot As Double, ZRot As Double) As Double()
         '   RotOrder:XYZ
         Dim XA As Double : Dim YA As Double : Dim ZA As Double
-        Dim PirateXRot As Double = Math.PI * XRot / 180
-        Dim PirateYRot As Double = Math.PI * YRot / 180
-        Dim PirateZRot As Double = Math.PI * ZRot / 180
+        Dim RadianXRot As Double = Math.PI * XRot / 180
+        Dim RadianYRot As Double = Math.PI * YRot / 180
+        Dim RadianZRot As Double = Math.PI * ZRot / 180
 
-        XA = X * Math.Cos(PirateZRot) * Math.Cos(PirateYRot) + Y * (Math.Cos(PirateZRot) * Math.Sin(PirateYRot) * Math.Sin(PirateXRot) - Math.Sin(PirateZRot) * Math.Cos(PirateXRot)) + Z * (Math.Cos(PirateZRot) * Math.Sin(PirateYRot) * Math.Cos(PirateXRot) + Math.Sin(PirateZRot) * Math.Sin(PirateXRot))
-        YA = X * Math.Sin(PirateZRot) * Math.Cos(PirateYRot) + Y * (Math.Sin(PirateZRot) * Math.Sin(PirateYRot) * Math.Sin(PirateXRot) + Math.Cos(PirateZRot) * Math.Cos(PirateXRot)) + Z * (Math.Sin(PirateZRot) * Math.Sin(PirateYRot) * Math.Cos(PirateXRot) - Math.Cos(PirateZRot) * Math.Sin(PirateXRot))
-        ZA = (-1) * X * Math.Sin(PirateYRot) + Y * Math.Cos(PirateYRot) * Math.Sin(PirateXRot) + Z * Math.Cos(PirateYRot) * Math.Cos(PirateXRot)
+        XA = X * Math.Cos(RadianZRot) * Math.Cos(RadianYRot) + Y * (Math.Cos(RadianZRot) * Math.Sin(RadianYRot) * Math.Sin(RadianXRot) - Math.Sin(RadianZRot) * Math.Cos(RadianXRot)) + Z * (Math.Cos(RadianZRot) * Math.Sin(RadianYRot) * Math.Cos(RadianXRot) + Math.Sin(RadianZRot) * Math.Sin(RadianXRot))
+        YA = X * Math.Sin(RadianZRot) * Math.Cos(RadianYRot) + Y * (Math.Sin(RadianZRot) * Math.Sin(RadianYRot) * Math.Sin(RadianXRot) + Math.Cos(RadianZRot) * Math.Cos(RadianXRot)) + Z * (Math.Sin(RadianZRot) * Math.Sin(RadianYRot) * Math.Cos(RadianXRot) - Math.Cos(RadianZRot) * Math.Sin(RadianXRot))
+        ZA = (-1) * X * Math.Sin(RadianYRot) + Y * Math.Cos(RadianYRot) * Math.Sin(RadianXRot) + Z * Math.Cos(RadianYRot) * Math.Cos(RadianXRot)
 
         Return {XA, YA, ZA}
     End Function
