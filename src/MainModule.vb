@@ -361,8 +361,7 @@ Module MainModule
         Dim GageBitmap As New System.Drawing.Bitmap(MainWindow.ColorGageBackImagePictureBox.Width, MainWindow.ColorGageBackImagePictureBox.Height)
         Dim GageGraphics As Graphics = Graphics.FromImage(GageBitmap)
 
-        ' Despite its name, GageStartPointX is passed as the y coordinate of each stripe.
-        Dim GageStartPointX As Integer = 17
+        Dim GageStartPointY As Integer = 17
         Dim GageEndPointX As Integer = 17 * 17
         Dim GageHeight As Integer = 21
 
@@ -376,7 +375,7 @@ Module MainModule
             Dim RGBBuff As Integer() = CalculateRGB(Tmp, GradationIndexNumber)
 
             Dim GageBrush As New SolidBrush(Color.FromArgb(255, RGBBuff(0), RGBBuff(1), RGBBuff(2)))
-            GageGraphics.FillRectangle(GageBrush, i, GageStartPointX, 2, GageHeight)
+            GageGraphics.FillRectangle(GageBrush, i, GageStartPointY, 2, GageHeight)
 
             GageBrush.Dispose()
 
