@@ -462,7 +462,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles ColorGageBackImagePictureBox.Click
+    Private Sub ColorGageBackImagePictureBox_Click(sender As Object, e As EventArgs) Handles ColorGageBackImagePictureBox.Click
 
     End Sub
 
@@ -585,7 +585,7 @@ Public Class MainWindow
     ''' FileOk fires only after a name is confirmed, so cancelling the dialog never opens the size
     ''' window.
     ''' </summary>
-    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SavePictureSaveFileDialog.FileOk
+    Private Sub SavePictureSaveFileDialog_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SavePictureSaveFileDialog.FileOk
 
         '   Show SaveImageSize window
 
