@@ -135,13 +135,7 @@ Module MainModule
                 Next
         End Select
 
-        ' Only the console log maps -1 to -1. The caller still gets the raw value.
-        Dim NoneSignBondOrder As Double = -1
-        If BondOrder <> -1 Then
-            NoneSignBondOrder = BondOrder
-        End If
-
-        Console.WriteLine("Parameter Index: " & ParameterTableIndex & ", Bond Length: " & Math.Round(BondLength, 2) & ", BO: " & Math.Round(NoneSignBondOrder, 2))
+        Console.WriteLine("Parameter Index: " & ParameterTableIndex & ", Bond Length: " & Math.Round(BondLength, 2) & ", BO: " & Math.Round(BondOrder, 2))
         Return BondOrder
     End Function
 
@@ -255,7 +249,6 @@ Module MainModule
         ' Single accumulates rounding at each 0.005 step, so the last sample may fall just short
         ' of 2 or be skipped.
         Dim Tmp As Single = 1
-        Tmp = 1
         ' Reset here because the loop only overwrites them when a sample meets the running
         ' extreme.
         IFP1 = 0 : IFP2 = 0
